@@ -1,0 +1,18 @@
+''' <summary>
+''' The main window: makes the program's folders, loads the step lists and offers the modules.
+''' </summary>
+Public Class Form1
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        MakeDir(Tempdir)
+        MakeDir(LibDir)
+        LoadIntroClock()
+        LoadSketchClock()
+        LoadPDesignClock()
+    End Sub
+
+    Private Sub Module_Click(sender As Object, e As EventArgs) Handles BtnIntro.Click, BtnSketcher.Click, BtnPartDesign.Click
+    End Sub
+
+    Private Sub ClearCacheToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearCacheToolStripMenuItem.Click
+    End Sub
+End Class
