@@ -11,7 +11,7 @@ Module FTP
     Public Sub GetZipFile(Ddir As String, ZZip As String)
 
 
-        Dim TZip As String = Tempdir & "\" & ZZip
+        Dim TZip As String = Path.Combine(Tempdir, ZZip)
         OK2go = False
         Try
             ' File.Delete does nothing when the file is absent, so only a locked or inaccessible

@@ -11,6 +11,15 @@ Public Class Form1
     End Sub
 
     Private Sub Module_Click(sender As Object, e As EventArgs) Handles BtnIntro.Click, BtnSketcher.Click, BtnPartDesign.Click
+        CurrModule = sender.Text
+        GetZipFile(FtpDlDir, CurrModule & ".zip")
+        If OK2go Then
+            MakeDir(LibDir)
+            UnZipItGood(LibDir, IO.Path.Combine(Tempdir, CurrModule & ".zip"), True)
+            PicVidDir = LibDir
+            ReadClockingFile(CurrModule)
+            Form2.Show()
+        End If
     End Sub
 
     Private Sub ClearCacheToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearCacheToolStripMenuItem.Click

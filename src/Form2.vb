@@ -145,7 +145,7 @@ Public Class Form2
 
         ' Any type other than "Pic" is played as a video.
         If MstrType = "Pic" Then
-            CurrPic = PicVidDir & "\" & MstrName
+            CurrPic = IO.Path.Combine(PicVidDir, MstrName)
             ' Image.FromFile throws FileNotFoundException when the file is missing.
             PB1.Image = Image.FromFile(CurrPic)
             PB1.SizeMode = PictureBoxSizeMode.StretchImage
@@ -156,7 +156,7 @@ Public Class Form2
             Me.Height = MediaHeight + TopBannerHeight + (BorderPx * 2) + 8 + 32
             GbVidBanner.Visible = False
         Else
-            CurrVid = PicVidDir & "\" & MstrName
+            CurrVid = IO.Path.Combine(PicVidDir, MstrName)
             Ax1.URL = CurrVid
             PB1.Visible = False
             Ax1.Enabled = True
@@ -199,7 +199,7 @@ Public Class Form2
             End Select
 
             If MstrGif <> "" Then
-                PbGif.Image = Image.FromFile(PicVidDir & "\" & MstrGif)
+                PbGif.Image = Image.FromFile(IO.Path.Combine(PicVidDir, MstrGif))
                 PbGif.Visible = True
             Else
                 PbGif.Visible = False

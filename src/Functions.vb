@@ -31,7 +31,7 @@ Module Functions
     ''' Computed once from Tempdir when the module loads. Changing Tempdir later does not move
     ''' LibDir.
     ''' </summary>
-    Public LibDir As String = Tempdir & "\Lib"
+    Public LibDir As String = Path.Combine(Tempdir, "Lib")
     Public FtpDlDir As String = "/var/www/html/Zorak/IN"
     Public PicVidDir As String = ""
 

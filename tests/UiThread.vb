@@ -24,6 +24,12 @@ Public Module UiThread
         Marshal.Invoke(Work)
     End Sub
 
+    Public Function RunOnUi(Of T)(Work As Func(Of T)) As T
+        Dim Result As T
+        RunOnUi(Sub() Result = Work())
+        Return Result
+    End Function
+
     ''' <summary>
     ''' Runs Work on the UI thread and closes each message box it shows, returning their texts.
     ''' </summary>
@@ -57,4 +63,18 @@ Public Module UiThread
     Public Sub ShowForm1()
         RunOnUi(Sub() MyProject.Forms.Form1.Show())
     End Sub
+
+    ''' <summary>
+    ''' Closes an open Form2, then chooses the module on Form1 as a user does.
+    ''' </summary>
+    Public Function ChooseModule(Name As String) As Form2
+        ShowForm1()
+        Return RunOnUi(Function()
+                           For Each Open In Application.OpenForms.OfType(Of Form2)().ToList()
+                               Open.Close()
+                           Next
+                           MyProject.Forms.Form1.GbModules.Controls.OfType(Of Button)().First(Function(b) b.Text = Name).PerformClick()
+                           Return MyProject.Forms.Form2
+                       End Function)
+    End Function
 End Module
