@@ -436,7 +436,8 @@ Public Class Form2
             MousePos(e.Location.ToString)
             CurrMouseDown = "MID"
         End If
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        ' Under Mono, a press or release while the middle button is held reports both buttons.
+        If e.Button.HasFlag(Windows.Forms.MouseButtons.Right) Then
             MousePos(e.Location.ToString)
             CurrMouseDown = "RIGHT"
         End If
@@ -608,7 +609,7 @@ Public Class Form2
             MousePos(e.Location.ToString)
             CurrMouseUp = "MID"
         End If
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If e.Button.HasFlag(Windows.Forms.MouseButtons.Right) Then
             MousePos(e.Location.ToString)
             CurrMouseUp = "RIGHT"
         End If
