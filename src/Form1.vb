@@ -5,6 +5,9 @@ Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MakeDir(Tempdir)
         MakeDir(LibDir)
+        PicVidLocTxt = IO.Path.Combine(Tempdir, "PicVid.txt")
+        CurrClassInfoLocTxt = IO.Path.Combine(Tempdir, "ClassInfo.txt")
+        ModuleCSVLocTxt = IO.Path.Combine(Tempdir, "ModuleCSV.txt")
         LoadIntroClock()
         LoadSketchClock()
         LoadPDesignClock()
@@ -18,10 +21,13 @@ Public Class Form1
             UnZipItGood(LibDir, IO.Path.Combine(Tempdir, CurrModule & ".zip"), True)
             PicVidDir = LibDir
             ReadClockingFile(CurrModule)
+            ReadWriteLine(PicVidLocTxt, PicVidDir, "W")
+            ReadWriteLine(ModuleCSVLocTxt, CurrModule, "W")
             Form2.Show()
         End If
     End Sub
 
     Private Sub ClearCacheToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearCacheToolStripMenuItem.Click
+        ClearCache()
     End Sub
 End Class
