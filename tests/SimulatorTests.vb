@@ -86,6 +86,7 @@ Public Class SimulatorTests
         For Each Gesture In Gestures
             Dim Form2 = OpenIntroAt(Gesture.Key)
             RunOnUi(Sub()
+                        Assert.Equal(Gesture.Value.Item1, MasterControl(3, Gesture.Key))
                         Gesture.Value.Item2.Invoke(Form2)
                         ' A step advances only when FigureItOut's gesture is the one it asks for.
                         Assert.Equal(Gesture.Key + 1, CurrMasterControlCnt)
@@ -182,10 +183,10 @@ Public Class SimulatorTests
 
     <Fact>
     Public Sub ReceiveCredit_ShowsOnTheLastFrameAndScoresEightyPercentAsAPass()
-        Dim Form2 = OpenIntroAt(38)
-        RunOnUi(Sub() Assert.False(Form2.BtnReceive.Visible))
-        Dim Form2AtEnd = OpenIntroAt(39)
+        Dim Form2AtEnd = OpenIntroAt(38)
         RunOnUi(Sub()
+                    Assert.False(Form2AtEnd.BtnReceive.Visible)
+                    Form2AtEnd.BFrameFwd.PerformClick()
                     Assert.True(Form2AtEnd.BtnReceive.Visible)
                     ErrorTotal = 7
                 End Sub)
