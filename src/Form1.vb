@@ -23,6 +23,8 @@ Public Class Form1
             ReadClockingFile(CurrModule)
             ReadWriteLine(PicVidLocTxt, PicVidDir, "W")
             ReadWriteLine(ModuleCSVLocTxt, CurrModule, "W")
+            ErrorTotal = 0
+            Form2.Close()
             Form2.Show()
         End If
     End Sub

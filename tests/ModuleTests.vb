@@ -12,6 +12,14 @@ Public Class ModuleTests
                     Assert.Equal(39, TotalMstrCnt)
                     Assert.True(Form2.Visible)
                     Assert.Equal("1 / 40", Form2.LblCurrFrame.Text)
+                    Form2.BFrameFwd.PerformClick()
+                End Sub)
+        ' A second module, chosen while Form2 is still open, starts afresh with no errors.
+        Form2 = ChooseModule("Sketcher")
+        RunOnUi(Sub()
+                    Assert.Equal("1 / 56", Form2.LblCurrFrame.Text)
+                    Assert.Equal("Errors: 0", Form2.LblErrors.Text)
+                    Assert.Equal(0, ErrorTotal)
                 End Sub)
     End Sub
 

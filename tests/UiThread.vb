@@ -65,14 +65,11 @@ Public Module UiThread
     End Sub
 
     ''' <summary>
-    ''' Closes an open Form2, then chooses the module on Form1 as a user does.
+    ''' Chooses the module on Form1 as a user does, with any Form2 still open.
     ''' </summary>
     Public Function ChooseModule(Name As String) As Form2
         ShowForm1()
         Return RunOnUi(Function()
-                           For Each Open In Application.OpenForms.OfType(Of Form2)().ToList()
-                               Open.Close()
-                           Next
                            MyProject.Forms.Form1.GbModules.Controls.OfType(Of Button)().First(Function(b) b.Text = Name).PerformClick()
                            Return MyProject.Forms.Form2
                        End Function)
