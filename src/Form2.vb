@@ -63,7 +63,7 @@ Public Class Form2
         GbError.Location = New Point(0, 0)
         GbVidBanner.Location = New Point(25, 200)
 
-        GbFrameControl.Location = New Point(X, LogoPic.Width + (Y * 2))
+        GbFrameControl.Location = New Point(X, LogoPic.Height + (Y * 2))
         BtnStart.Location = New Point(X, LogoPic.Height + GbFrameControl.Height + (Y * 3))
         BtnReceive.Location = New Point(X, (LogoPic.Height + GbFrameControl.Height + BtnStart.Height + (Y * 4)))
 
@@ -146,8 +146,11 @@ Public Class Form2
         ' Any type other than "Pic" is played as a video.
         If MstrType = "Pic" Then
             CurrPic = IO.Path.Combine(PicVidDir, MstrName)
-            ' Image.FromFile throws FileNotFoundException when the file is missing.
+            ' Image.FromFile throws FileNotFoundException when the file is missing. The previous
+            ' picture is disposed, which releases its file.
+            Dim OldPic As Image = PB1.Image
             PB1.Image = Image.FromFile(CurrPic)
+            OldPic?.Dispose()
             PB1.SizeMode = PictureBoxSizeMode.StretchImage
             PB1.Visible = True
             Ax1.Enabled = False
@@ -199,7 +202,9 @@ Public Class Form2
             End Select
 
             If MstrGif <> "" Then
+                Dim OldGif As Image = PbGif.Image
                 PbGif.Image = Image.FromFile(IO.Path.Combine(PicVidDir, MstrGif))
+                OldGif?.Dispose()
                 PbGif.Visible = True
             Else
                 PbGif.Visible = False

@@ -157,9 +157,8 @@ Module Misc
         FinalMouseButton = "Error"
 
         Try
-            ' At step 0 this index is -1 and throws. Both clock values then keep what they held
-            ' before.
-            LastClockMouse = MasterControl(3, CurrMasterControlCnt - 1)
+            ' Step 0 has no previous step.
+            LastClockMouse = If(CurrMasterControlCnt > 0, MasterControl(3, CurrMasterControlCnt - 1), Nothing)
             CurrClockMouse = MasterControl(3, CurrMasterControlCnt)
 
         Catch ex As Exception
