@@ -1,10 +1,9 @@
 ''' <summary>
-''' The main window: makes the program's folders, loads the step lists and offers the modules.
+''' The main window: makes the program's folder, loads the step lists and offers the modules.
 ''' </summary>
 Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MakeDir(Tempdir)
-        MakeDir(LibDir)
         PicVidLocTxt = IO.Path.Combine(Tempdir, "PicVid.txt")
         CurrClassInfoLocTxt = IO.Path.Combine(Tempdir, "ClassInfo.txt")
         ModuleCSVLocTxt = IO.Path.Combine(Tempdir, "ModuleCSV.txt")
