@@ -5,7 +5,7 @@ Public Class StartTests
         ShowForm1()
         RunOnUi(Sub()
                     Dim Form1 = MyProject.Forms.Form1
-                    Assert.True(IO.Directory.Exists(LibDir))
+                    Assert.True(IO.Directory.Exists(Tempdir))
                     For Each Expected In {("Intro", 39), ("Sketcher", 55), ("Part Design", 119)}
                         ReadClockingFile(Expected.Item1)
                         Assert.Equal(Expected.Item2, TotalMstrCnt)
