@@ -22,8 +22,8 @@ Public Class Form2
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim GetCurrDir As String = Nothing
         Dim RenrazoRightWin As Integer = 125 'the right window width
-        Dim X As Integer = (MediaWidth + 4)
-        Dim Y As Integer = 3
+        Dim RightColumnX As Integer = (MediaWidth + 4)
+        Dim Gap As Integer = 3
         ScreenHgt = Screen.PrimaryScreen.Bounds.Height
         ' Screens shorter than 828 px get a 735 px media height. Every later size and position is
         ' derived from MediaHeight, so this must run first.
@@ -55,7 +55,7 @@ Public Class Form2
         Ax1.Width = MediaWidth
         Ax1.Height = MediaHeight
 
-        LogoPic.Location = New Point(MediaWidth + Y, 2)
+        LogoPic.Location = New Point(MediaWidth + Gap, 2)
 
         LblBanner1.Location = New Point(MediaWidth / 6, TopBannerHeight + 11)
         LblBanner2.Location = New Point(MediaWidth / 6, MediaHeight + TopBannerHeight - 18)
@@ -63,9 +63,9 @@ Public Class Form2
         GbError.Location = New Point(0, 0)
         GbVidBanner.Location = New Point(25, 200)
 
-        GbFrameControl.Location = New Point(X, LogoPic.Height + (Y * 2))
-        BtnStart.Location = New Point(X, LogoPic.Height + GbFrameControl.Height + (Y * 3))
-        BtnReceive.Location = New Point(X, (LogoPic.Height + GbFrameControl.Height + BtnStart.Height + (Y * 4)))
+        GbFrameControl.Location = New Point(RightColumnX, LogoPic.Height + (Gap * 2))
+        BtnStart.Location = New Point(RightColumnX, LogoPic.Height + GbFrameControl.Height + (Gap * 3))
+        BtnReceive.Location = New Point(RightColumnX, (LogoPic.Height + GbFrameControl.Height + BtnStart.Height + (Gap * 4)))
 
         LocateDemMice(MousePicX)
         PbGif.Location = New Point(10, MediaHeight + TopBannerHeight - 199 - 20)
@@ -340,7 +340,7 @@ Public Class Form2
     End Sub
 
 
-    Private Sub Form1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+    Private Sub Form2_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         ' Scale is appended but Translate and Rotate prepend, so text is rotated 90°, then
         ' shifted, then doubled: its origin lands at x=1130.
         e.Graphics.ScaleTransform(2.0F, 2.0F, Drawing2D.MatrixOrder.Append)
@@ -420,7 +420,7 @@ Public Class Form2
         StartSim()
     End Sub
 
-    Private Sub Form4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PB1.MouseDown
+    Private Sub PB1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PB1.MouseDown
         Dim RightOK As Boolean = True
         SameMouseLocDown = True
         LMR_Mouse_Up = False
@@ -555,12 +555,12 @@ Public Class Form2
             If MUP = True Then
                 If MstrMseBtn = "PAN" Or MstrMseBtn = "CENTER" Or MstrMseBtn = "SLIDE" Or MstrMseBtn = "ZOOM" Or MstrMseBtn = "ROTATE" Then
                     If MstrMseBtn = "PAN" Or MstrMseBtn = "CENTER" Or MstrMseBtn = "SLIDE" Then
-                        ErrorShow(DecryptMouse(MstrMseBtn))
+                        ErrorShow(DescribeMouse(MstrMseBtn))
                     End If
                     If MstrMseBtn = "ZOOM" Or MstrMseBtn = "ROTATE" Then
                         ' ZOOM or ROTATE ending in RC shows no error but still fails the move.
                         If FinalMouseButton <> "RC" Then
-                            ErrorShow(DecryptMouse(MstrMseBtn))
+                            ErrorShow(DescribeMouse(MstrMseBtn))
                         End If
                     End If
                 Else
@@ -592,7 +592,7 @@ Public Class Form2
 
         Return GoodMove
     End Function
-    Private Sub Form1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PB1.MouseUp
+    Private Sub PB1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PB1.MouseUp
         Dim AllGreen As Boolean = False
         GbError.Visible = False
         LblBanner1.Visible = True

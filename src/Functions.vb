@@ -200,7 +200,7 @@ Module Functions
     ''' <summary>
     ''' Matching is case-sensitive. LC, RC, DC, NONE and unknown codes return "".
     ''' </summary>
-    Public Function DecryptMouse(InPut As String)
+    Public Function DescribeMouse(InPut As String)
         Dim PrettyPtr As String = ""
 
         If InPut = "CENTER" Then

@@ -13,12 +13,12 @@ Module Misc
 
     End Sub
     ''' <summary>
-    ''' Removes each subfolder of TempDir after emptying it. Directory.Delete is not recursive, so
+    ''' Removes each subfolder of Tempdir after emptying it. Directory.Delete is not recursive, so
     ''' it throws if a subfolder still holds a folder or a file that could not be deleted.
     ''' </summary>
     Public Sub ClearCache()
 
-        Dim MyDirs() As String = Directory.GetDirectories(TempDir)
+        Dim MyDirs() As String = Directory.GetDirectories(Tempdir)
         Dim MyDir As String
 
         For Each MyDir In MyDirs
