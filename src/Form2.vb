@@ -20,7 +20,6 @@ Public Class Form2
     Dim MousePicY As Integer = 80
     Dim SkipDc As Boolean = False
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim GetCurrDir As String = Nothing
         Dim RenrazoRightWin As Integer = 125 'the right window width
         Dim RightColumnX As Integer = (MediaWidth + 4)
         Dim Gap As Integer = 3
@@ -347,7 +346,6 @@ Public Class Form2
         e.Graphics.TranslateTransform(565.0F, 0.0F)
         e.Graphics.RotateTransform(90)
 
-        Dim TestScreen As String = LblMod.Text
         e.Graphics.DrawString(LblMod.Text, Font, Brushes.Green, New Point(0, 0))
 
     End Sub
@@ -421,7 +419,6 @@ Public Class Form2
     End Sub
 
     Private Sub PB1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PB1.MouseDown
-        Dim RightOK As Boolean = True
         SameMouseLocDown = True
         LMR_Mouse_Up = False
         Dim GoodMove As Boolean = True
@@ -593,7 +590,6 @@ Public Class Form2
         Return GoodMove
     End Function
     Private Sub PB1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PB1.MouseUp
-        Dim AllGreen As Boolean = False
         GbError.Visible = False
         LblBanner1.Visible = True
         SameMouseLocUp = True

@@ -179,13 +179,9 @@ Module Functions
     ''' conversion. The function always returns False.
     ''' </summary>
     Public Function MousePos(InPut As String)
-        Dim Howdy As Boolean = False
-        Dim MousePosTXT As String
-
         ' Track Mouse down left
 
-        MousePosTXT = InPut
-        MousePosTXT = MousePosTXT.Substring(1, (MousePosTXT.Length - 2))
+        Dim MousePosTXT As String = InPut.Substring(1, (InPut.Length - 2))
 
         temp1 = Split(MousePosTXT, "=")
         temp2 = Split(temp1(1), ",")
@@ -193,7 +189,7 @@ Module Functions
         MouseX = temp2(0)
         MouseY = temp1(2)
 
-        Return Howdy
+        Return False
 
     End Function
 

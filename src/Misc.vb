@@ -71,8 +71,6 @@ Module Misc
     ''' overwrite it.
     ''' </summary>
     Public Sub StuffMasterControl(InPut As String)
-        Dim GetOut As Boolean
-
         temp1 = Split(InPut, ",")
 
         MasterControl(0, MasterControlCnt) = MasterControlCnt.ToString
@@ -87,12 +85,7 @@ Module Misc
         MasterControl(9, MasterControlCnt) = temp1(9)
         MasterControl(10, MasterControlCnt) = temp1(10)
 
-        GetOut = False
-        If MasterControl(2, MasterControlCnt) = "End Simulation.jpg" Then
-            GetOut = True
-        End If
-
-        If Not GetOut Then
+        If MasterControl(2, MasterControlCnt) <> "End Simulation.jpg" Then
             MasterControlCnt = MasterControlCnt + 1
             CurrMasterControlCnt = MasterControlCnt
             TotalMstrCnt = MasterControlCnt
@@ -105,8 +98,6 @@ Module Misc
     ''' count at 0.
     ''' </summary>
     Public Sub ReadClockingFile(Input As String)
-        Dim temp As String = Nothing
-
         Form1.ListBox1.Items.Clear()
 
         MasterControlCnt = 0
