@@ -469,8 +469,8 @@ Public Class Form2
         PkWinYmaxDown = MouseYdown + 20
 
         ' Straight-line distance, e.g. from (0,0) to (3,4) is 5.
-        MouseDeltaRad = Math.Sqrt(Math.Pow(CDbl(OldMouseX - MouseX), 2) + Math.Pow(CDbl(OldMouseY - MouseY), 2))
-        LeftDeltaRad = Math.Sqrt(Math.Pow(CDbl(OldLeftMouseXdown - MouseX), 2) + Math.Pow(CDbl(OldLeftMouseYdown - MouseY), 2))
+        MouseDeltaRad = Math.Sqrt(Math.Pow(OldMouseX - MouseX, 2) + Math.Pow(OldMouseY - MouseY, 2))
+        LeftDeltaRad = Math.Sqrt(Math.Pow(OldLeftMouseXdown - MouseX, 2) + Math.Pow(OldLeftMouseYdown - MouseY, 2))
 
         ' FigureItOut runs before the Old positions are updated, so it sees the previous press.
         FigureItOut()
@@ -508,7 +508,7 @@ Public Class Form2
         If GoodMove Then
             ' Checked silently on press (no error banner). On success MouseDownSatisfy makes the
             ' matching release skip its own check, so one click cannot advance two steps.
-            If CBool(AllOK(False)) = True Then
+            If AllOK(False) Then
                 CurrMasterControlCnt = CurrMasterControlCnt + 1
                 LblCurrFrame.Text = (CurrMasterControlCnt + 1) & " / " & (TotalMstrCnt + 1)
                 StartSim()
@@ -521,10 +521,10 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Returns Object, hence CBool at the call sites. Only a release (MUP True) shows the error
-    ''' banner. The key-hold message boxes appear on both press and release.
+    ''' Only a release (MUP True) shows the error banner. The key-hold message boxes appear on both
+    ''' press and release.
     ''' </summary>
-    Private Function AllOK(ByVal MUP As Boolean)
+    Private Function AllOK(ByVal MUP As Boolean) As Boolean
         Dim GoodLoc As Boolean = True
         Dim GoodMove As Boolean = True
         ' Bounds are inclusive.
@@ -631,7 +631,7 @@ Public Class Form2
         PkWinYminUp = MouseYup - 20
         PkWinYmaxUp = MouseYup + 20
 
-        MouseDeltaRad = Math.Sqrt(Math.Pow(CDbl(OldMouseX - MouseX), 2) + Math.Pow(CDbl(OldMouseY - MouseY), 2))
+        MouseDeltaRad = Math.Sqrt(Math.Pow(OldMouseX - MouseX, 2) + Math.Pow(OldMouseY - MouseY, 2))
 
         OldMouseX = MouseX
         OldMouseY = MouseY
@@ -644,7 +644,7 @@ Public Class Form2
             Exit Sub
         End If
 
-        If CBool(AllOK(True)) = True Then
+        If AllOK(True) Then
             CurrMasterControlCnt = CurrMasterControlCnt + 1
             LblCurrFrame.Text = (CurrMasterControlCnt + 1) & " / " & (TotalMstrCnt + 1)
             StartSim()
