@@ -1,8 +1,8 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs J4 to J7 through Form2's own handlers on the Intro lesson: PB1's MouseDown and MouseUp
-''' events are raised with MouseEventArgs as Mono gives them.
+''' Steps, typed text, frame control and credit through Form2's own handlers on the Intro lesson:
+''' PB1's MouseDown and MouseUp events are raised with MouseEventArgs as Mono gives them.
 ''' </summary>
 <Collection("UI")>
 Public Class SimulatorTests
